@@ -1,0 +1,21 @@
+Option Strict On
+
+Imports System.IO.Ports
+
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private AUselector As Byte = 0
+    Private MerkerButtonGetSetting As Byte = 0
+    Private MarkerDataSafed As Byte = 0
+    ''' <summary>
+    ''' Declared as Object, so Option Strict On requires explicit conversion before comparisons.
+    ''' </summary>
+    Private MarkerDataTransfered As Object = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class
