@@ -5,7 +5,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Lists the serial ports in numeric order. Single-digit numbers get a space after COM so they
     ''' sort before two-digit ones, and the space is removed after sorting. COM10 and COM3 become
-    ''' COM3, COM10. A name whose text after the third character is not a number makes CType throw.
+    ''' COM3, COM10. A name that does not begin with COM, such as /dev/ttyS0 under Mono, is listed
+    ''' as it is.
     ''' </summary>
     Private Sub ComPorts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim intCounter As Integer
@@ -14,13 +15,13 @@ Partial Public Class Form1
 
         If portnames.Length > 0 Then
             For intCounter = 0 To portnames.Length - 1
-                If CType(portnames(intCounter).Substring(3), Integer) < 10 Then
+                If portnames(intCounter).StartsWith("COM") AndAlso CType(portnames(intCounter).Substring(3), Integer) < 10 Then
                     portnames(intCounter) = "COM " & portnames(intCounter).Substring(3)
                 End If
             Next
             Array.Sort(portnames)
             For intCounter = 0 To portnames.Length - 1
-                portnames(intCounter) = "COM" & portnames(intCounter).Substring(3).Trim()
+                If portnames(intCounter).StartsWith("COM") Then portnames(intCounter) = "COM" & portnames(intCounter).Substring(3).Trim()
             Next
         End If
 
@@ -52,8 +53,8 @@ Partial Public Class Form1
             CBXcomport.Enabled = False
             CMDgetTransmitterSettings.Enabled = True
             Timer1.Enabled = True
-            ' The list holds names in COMn form, so the selected text is used as the port name
-            ' directly.
+            ' The list holds the names as the system gives them (COMn, or a device path under
+            ' Mono), so the selected text is used as the port name directly.
             SerialPort1.PortName = CBXcomport.Text
             SerialPort1.BaudRate = 115200
             SerialPort1.Open()
