@@ -572,6 +572,16 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Under Mono SerialPort raises no DataReceived, so each tick hands the bytes that wait to
+    ''' SerialPort1_DataReceived. Elsewhere the event does it, and the tick leaves the port alone.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead > 0 Then
+            SerialPort1_DataReceived(SerialPort1, Nothing)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Sends the unit to the device as four separate commands, 1 to 4, one character each. Shorter
     ''' text is padded with spaces, and an empty box sends four spaces. Text longer than four
     ''' characters matches no branch, so the letters stay Chr(0) and four zero codes go out.
