@@ -531,7 +531,7 @@ Partial Public Class Form1
                     LBLRange3.Text = "0 - " & Range
                     NUDsetRange.Value = Range
 
-                    LBLmaxRangeAU.Text = Range
+                    LBLmaxRangeAU.Text = MaxRangeInAU
 
                     MarkerSystemFailORcleaning = buffer(56)
                     If MarkerSystemFailORcleaning = 1 Then RDBcleaning.Checked = True
