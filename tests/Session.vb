@@ -37,20 +37,20 @@ Public Class Session
         Find(Of Button)(Name).PerformClick()
     End Sub
 
-    ''' <summary>Lets Form1 run (its timer reads the port) until the condition holds, 10 s at most.</summary>
+    ''' <summary>Lets Form1 run until the condition holds, 10 s at most.</summary>
     Public Shared Sub Wait(Condition As Func(Of Boolean))
-        Dim Deadline = DateTime.UtcNow.AddSeconds(10)
-        While Not Condition() AndAlso DateTime.UtcNow < Deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
+        Pump(Condition, DateTime.UtcNow.AddSeconds(10))
         Assert.True(Condition(), "waited 10 s in vain")
     End Sub
 
     ''' <summary>Lets Form1 run for the time given, for a test that something does not come.</summary>
     Public Shared Sub Pause(Milliseconds As Integer)
-        Dim Deadline = DateTime.UtcNow.AddMilliseconds(Milliseconds)
-        While DateTime.UtcNow < Deadline
+        Pump(Function() False, DateTime.UtcNow.AddMilliseconds(Milliseconds))
+    End Sub
+
+    ''' <summary>Runs Form1's messages (its timer reads the port) until the condition holds or the deadline passes.</summary>
+    Shared Sub Pump(Condition As Func(Of Boolean), Deadline As DateTime)
+        While Not Condition() AndAlso DateTime.UtcNow < Deadline
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
