@@ -11,11 +11,11 @@ Public Class Session
     ReadOnly Socat As Process
     ReadOnly Lines As New List(Of String)
 
-    Public Sub New(Optional Raw As String = "0.25", Optional Language As String = "CMDenglish")
+    Public Sub New(Optional Raw As String = "0.25", Optional Language As String = "CMDenglish", Optional Fault As String = "")
         Dim Stub = Path.Combine(Path.GetDirectoryName(GetType(Session).Assembly.Location),
                                 "../../../../stubs/Transmitter/bin/Debug/net48/Transmitter.exe")
         Socat = New Process With {.StartInfo = New ProcessStartInfo("socat",
-            "pty,raw,echo=0,link=" & Port & " EXEC:""mono " & Path.GetFullPath(Stub) & " " & Raw & """") With {
+            "pty,raw,echo=0,link=" & Port & " EXEC:""mono " & Path.GetFullPath(Stub) & " " & Raw & " " & Fault & """") With {
             .UseShellExecute = False, .RedirectStandardError = True}}
         AddHandler Socat.ErrorDataReceived, Sub(sender, e)
                                                  If e.Data IsNot Nothing Then SyncLock Lines : Lines.Add(e.Data) : End SyncLock
@@ -97,9 +97,9 @@ Public Class Session
     End Sub
 
     ''' <summary>
-    ''' Runs the action while a timer answers the first window it opens over Form1 (a message box
-    ''' or a file dialog) with the result given, after typing the file name given into it.
-    ''' Returns that window's text.
+    ''' Runs the action while a timer answers each window it opens over Form1 (a message box or a
+    ''' file dialog) with the result given; into the first one it types the file name given
+    ''' instead. Returns the last such window's text.
     ''' </summary>
     Public Shared Function Answer(Result As DialogResult, Action As Action, Optional FileName As String = Nothing) As String
         Dim Shown As String = Nothing
@@ -107,13 +107,13 @@ Public Class Session
         AddHandler Timer.Tick, Sub()
                                    Dim Modal = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.Modal)
                                    If Modal Is Nothing Then Return
-                                   Timer.Stop()
                                    Shown = Modal.Text
                                    If FileName Is Nothing Then
                                        Modal.DialogResult = Result
                                    Else
                                        Modal.Controls.OfType(Of ComboBox)().Single(Function(C) C.GetType() Is GetType(ComboBox) AndAlso C.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
                                        CType(Modal.AcceptButton, Button).PerformClick()
+                                       FileName = Nothing
                                    End If
                                End Sub
         Timer.Start()

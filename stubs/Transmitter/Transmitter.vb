@@ -1,8 +1,10 @@
 ' Stands in for the measuring transmitter, which these machines do not have. It reads the
 ' program's commands (id:value:126:) on standard input and writes the transmitter's frames on
 ' standard output; socat joins both to a pseudo-terminal (see stubs/start). Its one argument is
-' the raw reading in AU that its measuring frames are computed from (default 0.25). Each command
-' taken and each frame sent is logged on standard error.
+' the raw reading in AU that its measuring frames are computed from (default 0.25); a second
+' argument imitates a fault of the line: "split" sends the 94 frame in two parts 0.12 s apart,
+' "garbled" ends it with 0 in place of 126. Each command taken and each frame sent is logged on
+' standard error.
 Module Transmitter
 
     ''' <summary>
@@ -32,12 +34,14 @@ Module Transmitter
 
     Dim Values As New Dictionary(Of Integer, Integer)(Defaults)
     Dim Raw As Decimal = 0.25D
+    Dim Fault As String = ""
     ReadOnly Gate As New Object()
     Dim LastFrame As DateTime = DateTime.MinValue
     ReadOnly Output As Stream = Console.OpenStandardOutput()
 
     Sub Main(args As String())
         If args.Length > 0 Then Raw = Decimal.Parse(args(0), CultureInfo.InvariantCulture)
+        If args.Length > 1 Then Fault = args(1)
         Dim Reader As New Thread(AddressOf ReadCommands) With {.IsBackground = True}
         Reader.Start()
         While Reader.IsAlive
@@ -98,8 +102,14 @@ Module Transmitter
             Dim Wait = LastFrame.AddSeconds(0.3) - DateTime.UtcNow
             If Wait > TimeSpan.Zero Then Thread.Sleep(Wait)
             Dim Bytes = Frame()
-            Output.Write(Bytes, 0, Bytes.Length)
+            Dim Part = If(Name = "94" AndAlso Fault = "split", Bytes.Length \ 2, Bytes.Length)
+            Output.Write(Bytes, 0, Part)
             Output.Flush()
+            If Part < Bytes.Length Then
+                Thread.Sleep(120)
+                Output.Write(Bytes, Part, Bytes.Length - Part)
+                Output.Flush()
+            End If
             LastFrame = DateTime.UtcNow
             Console.Error.WriteLine("sent " & Name)
         End SyncLock
@@ -112,7 +122,7 @@ Module Transmitter
                 Frame.Add(CByte((Values(SettingsLayout(Field, 0)) >> (8 * Part)) And &HFF))
             Next
         Next
-        Frame.Add(126)
+        Frame.Add(If(Fault = "garbled", CByte(0), CByte(126)))
         Return Frame.ToArray()
     End Function
 
