@@ -62,7 +62,10 @@ Partial Public Class Form1
             SerialPort1.RtsEnable = True
 
             SerialPort1.WriteTimeout = 10000
-            SerialPort1.ReadTimeout = 10000
+            ' A frame that comes in parts is read whole: ReadByte waits 0.2 s at most for its rest,
+            ' which takes a few milliseconds, so that a part whose rest never comes is dropped
+            ' before the next frame and that frame is read from its first byte.
+            SerialPort1.ReadTimeout = 200
         Catch ex As Exception
             MessageBox.Show("Can Not open Comport, select active Comport first! " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CMDConnect.Enabled = True
@@ -123,11 +126,14 @@ Partial Public Class Form1
                 ' chunk. Index 0 stays unused, and one spare slot follows the last byte.
                 Dim buffer(Bytes + 1) As Byte
 
-                ' A measuring frame reads up to byte 13, a system set frame up to byte 12 and a
-                ' settings frame up to byte 62. A shorter chunk throws, and the empty Catch drops
-                ' the rest of it, while controls already written keep their new values.
+                ' A measuring frame is 13 bytes, a system set frame 12 and a settings frame 63. A
+                ' frame may come in more than one chunk, so its first byte gives its length and
+                ' ReadByte waits for the bytes still to come (see ReadTimeout in Connect).
                 If Bytes > 0 Then
-                    For i = 1 To Bytes
+                    buffer(1) = SerialPort1.ReadByte
+                    Bytes = Math.Max(Bytes, If(buffer(1) = 94, 63, If(buffer(1) = 35, 12, 13)))
+                    ReDim Preserve buffer(Bytes + 1)
+                    For i = 2 To Bytes
                         buffer(i) = SerialPort1.ReadByte
                     Next
 
@@ -299,7 +305,11 @@ Partial Public Class Form1
                     LBL_ReceiveData.Show()
                     LBL_ReceiveData.Text = LBL_ReceiveDataText
                     StopByte = buffer(Bytes)
-                    If StopByte = -127 Then Exit Sub
+                    ' A frame whose last byte is not 126 is refused before any field is applied.
+                    If StopByte <> 126 Then
+                        LBL_ReceiveData.Text = "Data transfer incorrect, " & vbNewLine & "please try again"
+                        Exit Sub
+                    End If
 
                     'understand unit system*****************************************************************
                     Unit1 = buffer(4)
@@ -556,8 +566,8 @@ Partial Public Class Form1
 
                     StopByte = buffer(Bytes)
 
-                    ' Every field above has already been applied when the last byte is checked. A
-                    ' value other than 126 only leaves the warning label visible.
+                    ' The last byte was checked before the fields were applied; a value other than
+                    ' 126 leaves the warning label visible.
                     If Not StopByte = 126 Then
                         LBL_ReceiveData.Text = "Data transfer incorrect, " & vbNewLine & "please try again"
                         Exit Sub

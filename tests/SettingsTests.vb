@@ -24,6 +24,25 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ASettingsFrameInTwoPartsIsReadWholeAndAGarbledOneIsNotApplied()
+        Using S As New Session(Fault:="split")
+            S.Open()
+            Assert.Equal(5D, S.Find(Of NumericUpDown)("NUDdamp").Value)
+            Assert.Equal("2.5", S.Find(Of Label)("LBLmaxRangeAU").Text)
+            Session.Wait(Function() S.Find(Of Label)("LBLmeasuringResult1").Text = "20")
+        End Using
+        Using S As New Session(Fault:="garbled")
+            S.Connect()
+            S.Click("CMDgetTransmitterSettings")
+            S.WaitFor("30:1:126:")
+            Session.Wait(Function() S.Find(Of Label)("LBL_ReceiveData").Text.StartsWith("Data transfer incorrect"))
+            Assert.Equal("", S.Find(Of TextBox)("TBXmeasuringUnit").Text)
+            Assert.Empty(S.Values(1))
+            Assert.Empty(S.Values(6))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BasicSettingsAreSentOnChange()
         Using S As New Session()
             S.Open()
