@@ -114,9 +114,12 @@ Partial Public Class Form1
     Private Sub SerialPort1_DataReceived(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
             If SerialPort1.IsOpen Then
-                ' SerialPort raises DataReceived on a worker thread. Turning this check off lets
-                ' the handler write to the controls without Invoke.
-                Control.CheckForIllegalCrossThreadCalls = False
+                ' SerialPort raises DataReceived on a worker thread, so the handler runs again on
+                ' the form's thread, which alone may write to the controls.
+                If InvokeRequired Then
+                    BeginInvoke(New SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e)
+                    Exit Sub
+                End If
                 Dim i, Bytes As Integer
                 Dim d As Decimal
                 Dim ReceivedMeasuringValueHighByte, ReceivedMeasuringValueLowByte, ReceivedMeasuringValueLowByte2, ReceivedMeasuringValueLowByte3 As Byte
