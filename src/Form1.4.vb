@@ -70,7 +70,9 @@ Partial Public Class Form1
             MessageBox.Show("Can Not open Comport, select active Comport first! " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CMDConnect.Enabled = True
             CMDdisconnect.Enabled = False
-            CMDgetTransmitterSettings.Enabled = True
+            CMDgetTransmitterSettings.Enabled = False
+            CMDapplySettings.Enabled = False
+            Timer1.Enabled = False
             CBXcomport.Enabled = True
         End Try
 
