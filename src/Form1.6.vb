@@ -47,9 +47,8 @@ Partial Public Class Form1
             SaveFileDialog1.FilterIndex = 1
             SaveFileDialog1.FileName = ""
 
-            ' The dialog result is not checked. A cancelled dialog leaves FileName empty,
-            ' WriteAllText then throws and the empty Catch swallows it, so nothing is written.
-            SaveFileDialog1.ShowDialog()
+            ' A cancelled dialog writes nothing and leaves the settings unsaved.
+            If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Try
 
             Dim Konfigdatei As String
 
@@ -57,15 +56,15 @@ Partial Public Class Form1
 
             ' False overwrites an existing file instead of appending to it.
             My.Computer.FileSystem.WriteAllText(Konfigdatei, TBXsettings.Text, False)
+            MarkerDataSafed = 1
 
         Catch ex As Exception
+            MsgBox("Cannot write file to disk. Original error: " & ex.Message)
         End Try
 
         ' TBXsettings is only a staging buffer for the file text and is emptied again after each
         ' save.
         TBXsettings.Clear()
-
-        MarkerDataSafed = 1
 
     End Sub
 

@@ -88,7 +88,8 @@ Public Class SettingsTests
         Dim FileName = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         Using S As New Session()
             S.Open()
-            Session.Answer(DialogResult.OK, Sub() S.Click("CMDsafeToFile"), FileName)
+            Dim Dialog = Session.Answer(DialogResult.OK, Sub() S.Click("CMDsafeToFile"), FileName)
+            Assert.NotEqual(Dialog, Session.Answer(DialogResult.OK, Sub() S.Click("CMDsafeToFile"), "/proc/settings.txt"))
         End Using
         Dim Fields = File.ReadAllText(FileName).Split(":"c)
         File.Delete(FileName)
