@@ -78,10 +78,12 @@ Partial Public Class Form1
         OpenFileDialog1.FileName = ""
         Dim data As String
         Dim Settings() As String
+        Dim SettingsFile As IO.Stream = Nothing
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
 
-                If OpenFileDialog1.OpenFile IsNot Nothing Then
+                SettingsFile = OpenFileDialog1.OpenFile
+                If SettingsFile IsNot Nothing Then
 
                     TBXsettings.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
 
@@ -92,9 +94,9 @@ Partial Public Class Form1
 
             Finally
 
-                If OpenFileDialog1.OpenFile IsNot Nothing Then
+                If SettingsFile IsNot Nothing Then
 
-                    OpenFileDialog1.OpenFile.Close()
+                    SettingsFile.Close()
 
                 End If
                 ' This runs in Finally, after the read has succeeded or failed.
@@ -103,73 +105,79 @@ Partial Public Class Form1
                 ' empty. Indexes 0 to 39 are read, so a file needs at least 40 fields.
                 Settings = Split(data, ":")
 
-                ' Strings are converted implicitly with the current culture. A file written under
-                ' a different decimal separator may convert wrongly or throw. A value outside a
-                ' NumericUpDown's Minimum and Maximum throws when assigned.
-                NUDsetMaxRange.Value = Settings(0)
-                TBXmeasuringUnit.Text = Settings(1)
-                NUDdamp.Value = Settings(2)
-                NUDoffset.Value = Settings(3)
-                NUDgain.Value = Settings(4)
-                NUDsetpoint.Value = Settings(5)
-                NUDhysterese.Value = Settings(6)
-                NUDadjustMeasChSignal.Value = Settings(7)
-                NUDadjustRefChSignal.Value = Settings(8)
-                NUDlampVoltage.Value = Settings(9)
-                NUD_AOzero.Value = Settings(10)
-                NUD_AOspan.Value = Settings(11)
-                RefChannelZeroSignal = Settings(12)
-                MeasChannelZeroSignal = Settings(13)
-                RefChDarkCurrent = Settings(14)
-                MeasChDarkCurrent = Settings(15)
+                ' A file with fewer than 40 fields, or a text left empty by a failed read, is
+                ' reported, and the fields read up to there keep their new values.
+                Try
+                    ' Strings are converted implicitly with the current culture. A file written under
+                    ' a different decimal separator may convert wrongly or throw. A value outside a
+                    ' NumericUpDown's Minimum and Maximum throws when assigned.
+                    NUDsetMaxRange.Value = Settings(0)
+                    TBXmeasuringUnit.Text = Settings(1)
+                    NUDdamp.Value = Settings(2)
+                    NUDoffset.Value = Settings(3)
+                    NUDgain.Value = Settings(4)
+                    NUDsetpoint.Value = Settings(5)
+                    NUDhysterese.Value = Settings(6)
+                    NUDadjustMeasChSignal.Value = Settings(7)
+                    NUDadjustRefChSignal.Value = Settings(8)
+                    NUDlampVoltage.Value = Settings(9)
+                    NUD_AOzero.Value = Settings(10)
+                    NUD_AOspan.Value = Settings(11)
+                    RefChannelZeroSignal = Settings(12)
+                    MeasChannelZeroSignal = Settings(13)
+                    RefChDarkCurrent = Settings(14)
+                    MeasChDarkCurrent = Settings(15)
 
-                RDB1 = Settings(16)
-                RDB2 = Settings(17)
-                RDB3 = Settings(18)
-                RDB4 = Settings(19)
-                RDB5 = Settings(20)
-                RDB6 = Settings(21)
-                RDB7 = Settings(22)
-                NUDsetRange.Value = Settings(23)
-                CHBX1 = Settings(24)
-                NUDsample1.Value = Settings(25)
-                NUDsample2.Value = Settings(26)
-                NUDsample3.Value = Settings(27)
-                NUDsample4.Value = Settings(28)
-                MaxRangeInAU = Settings(29)
-                CHBX2 = Settings(30)
-                MarkerSystemFailORcleaning = Settings(31)
-                NUDcleaningIntervall.Value = Settings(32)
-                NUDcleaningDuration.Value = Settings(33)
-                NUDcleaningDelay.Value = Settings(34)
-                RDB8 = Settings(35)
-                NUD_Conc1.Value = Settings(36)
-                NUD_Conc2.Value = Settings(37)
-                NUD_Conc3.Value = Settings(38)
-                NUD_Conc4.Value = Settings(39)
+                    RDB1 = Settings(16)
+                    RDB2 = Settings(17)
+                    RDB3 = Settings(18)
+                    RDB4 = Settings(19)
+                    RDB5 = Settings(20)
+                    RDB6 = Settings(21)
+                    RDB7 = Settings(22)
+                    NUDsetRange.Value = Settings(23)
+                    CHBX1 = Settings(24)
+                    NUDsample1.Value = Settings(25)
+                    NUDsample2.Value = Settings(26)
+                    NUDsample3.Value = Settings(27)
+                    NUDsample4.Value = Settings(28)
+                    MaxRangeInAU = Settings(29)
+                    CHBX2 = Settings(30)
+                    MarkerSystemFailORcleaning = Settings(31)
+                    NUDcleaningIntervall.Value = Settings(32)
+                    NUDcleaningDuration.Value = Settings(33)
+                    NUDcleaningDelay.Value = Settings(34)
+                    RDB8 = Settings(35)
+                    NUD_Conc1.Value = Settings(36)
+                    NUD_Conc2.Value = Settings(37)
+                    NUD_Conc3.Value = Settings(38)
+                    NUD_Conc4.Value = Settings(39)
 
-                LBLrefSignalRefsCh.Text = "Ref. Signal Reference Ch.: " & RefChannelZeroSignal
-                LBLrefSignalMeasCh.Text = "Ref. Signal Measuring Ch.: " & MeasChannelZeroSignal
-                LBLdarkCurrentCh2.Text = "Dark Current Ref. Ch.: " & RefChDarkCurrent
-                LBLdarkCurrentCh1.Text = "Dark Current Meas. Ch.: " & MeasChDarkCurrent
+                    LBLrefSignalRefsCh.Text = "Ref. Signal Reference Ch.: " & RefChannelZeroSignal
+                    LBLrefSignalMeasCh.Text = "Ref. Signal Measuring Ch.: " & MeasChannelZeroSignal
+                    LBLdarkCurrentCh2.Text = "Dark Current Ref. Ch.: " & RefChDarkCurrent
+                    LBLdarkCurrentCh1.Text = "Dark Current Meas. Ch.: " & MeasChDarkCurrent
 
-                ' Changing Checked here raises the CheckedChanged handlers. While the port is
-                ' open, loading a file therefore also sends the measuring-mode and
-                ' analog-output-on-error commands to the device.
-                If RDB1 = 1 Then RDBSingleWavelenght.Checked = True Else RDBSingleWavelenght.Checked = False
-                If RDB2 = 1 Then RDBdualWavelength.Checked = True Else RDBdualWavelength.Checked = False
-                If RDB3 = 1 Then RDBscatteredLight.Checked = True Else RDBscatteredLight.Checked = False
-                If RDB4 = 1 Then RDB_0to20.Checked = True Else RDB_0to20.Checked = False
-                If RDB5 = 1 Then RDB_4to20.Checked = True Else RDB_4to20.Checked = False
-                If RDB6 = 1 Then RDB_AOonError2mA.Checked = True Else RDB_AOonError2mA.Checked = False
-                If RDB8 = 1 Then RDB_AOonError20mA.Checked = True Else RDB_AOonError20mA.Checked = False
-                If RDB7 = 1 Then RDB_AOonError22mA.Checked = True Else RDB_AOonError22mA.Checked = False
-                If CHBX1 = 1 Then CHBXmeasureAU.Checked = True Else CHBXmeasureAU.Checked = False
-                If CHBX2 = 1 Then CHBXmeasureTransmission.Checked = True Else CHBXmeasureTransmission.Checked = False
-                ' 0 selects system-fail handling and hides the cleaning parameters; 1 selects
-                ' cleaning and shows them.
-                If MarkerSystemFailORcleaning = 0 Then RDBSysFail.Checked = True : TLPcleaningParameter.Hide() Else RDBcleaning.Checked = False : TLPcleaningParameter.Show()
-                If MarkerSystemFailORcleaning = 1 Then RDBcleaning.Checked = True : TLPcleaningParameter.Show() Else RDBcleaning.Checked = False : TLPcleaningParameter.Hide()
+                    ' Changing Checked here raises the CheckedChanged handlers. While the port is
+                    ' open, loading a file therefore also sends the measuring-mode and
+                    ' analog-output-on-error commands to the device.
+                    If RDB1 = 1 Then RDBSingleWavelenght.Checked = True Else RDBSingleWavelenght.Checked = False
+                    If RDB2 = 1 Then RDBdualWavelength.Checked = True Else RDBdualWavelength.Checked = False
+                    If RDB3 = 1 Then RDBscatteredLight.Checked = True Else RDBscatteredLight.Checked = False
+                    If RDB4 = 1 Then RDB_0to20.Checked = True Else RDB_0to20.Checked = False
+                    If RDB5 = 1 Then RDB_4to20.Checked = True Else RDB_4to20.Checked = False
+                    If RDB6 = 1 Then RDB_AOonError2mA.Checked = True Else RDB_AOonError2mA.Checked = False
+                    If RDB8 = 1 Then RDB_AOonError20mA.Checked = True Else RDB_AOonError20mA.Checked = False
+                    If RDB7 = 1 Then RDB_AOonError22mA.Checked = True Else RDB_AOonError22mA.Checked = False
+                    If CHBX1 = 1 Then CHBXmeasureAU.Checked = True Else CHBXmeasureAU.Checked = False
+                    If CHBX2 = 1 Then CHBXmeasureTransmission.Checked = True Else CHBXmeasureTransmission.Checked = False
+                    ' 0 selects system-fail handling and hides the cleaning parameters; 1 selects
+                    ' cleaning and shows them.
+                    If MarkerSystemFailORcleaning = 0 Then RDBSysFail.Checked = True : TLPcleaningParameter.Hide() Else RDBcleaning.Checked = False : TLPcleaningParameter.Show()
+                    If MarkerSystemFailORcleaning = 1 Then RDBcleaning.Checked = True : TLPcleaningParameter.Show() Else RDBcleaning.Checked = False : TLPcleaningParameter.Hide()
+                Catch Ex As Exception
+                    MsgBox("Cannot read file from disk. Original error: " & Ex.Message)
+                End Try
 
             End Try
 

@@ -106,7 +106,10 @@ Public Class SettingsTests
         File.WriteAllText(FileName, "150:FTU:7:1.5:1.2:40:2:20:22:600:3:1.1:3800:3850:21:26:1:0:0:1:0:1:0:90:0:0.5:0.6:0.7:0.8:3.1:0:1:90:15:45:0:40:90:120:150:")
         Using S As New Session()
             S.Open()
-            Session.Answer(DialogResult.OK, Sub() S.Click("CMDreadFromFile"), FileName)
+            Dim Dialog = Session.Answer(DialogResult.OK, Sub() S.Click("CMDreadFromFile"), FileName)
+            Dim Open = Process.Start(New ProcessStartInfo("find", "/proc/" & Process.GetCurrentProcess().Id & "/fd -lname " & FileName) With {
+                .UseShellExecute = False, .RedirectStandardOutput = True})
+            Assert.Equal("", Open.StandardOutput.ReadToEnd())
             File.Delete(FileName)
             S.WaitFor("32:3.1:126:")
             Assert.Equal(150D, S.Find(Of NumericUpDown)("NUDsetMaxRange").Value)
@@ -118,6 +121,11 @@ Public Class SettingsTests
             For Each Name In {"RDBSingleWavelenght", "RDB_0to20", "RDB_AOonError2mA", "RDBcleaning"}
                 Assert.True(S.Find(Of RadioButton)(Name).Checked, Name)
             Next
+
+            File.WriteAllText(FileName, "80:FTU:7:")
+            Assert.NotEqual(Dialog, Session.Answer(DialogResult.OK, Sub() S.Click("CMDreadFromFile"), FileName))
+            File.Delete(FileName)
+            Assert.Equal(80D, S.Find(Of NumericUpDown)("NUDsetMaxRange").Value)
         End Using
     End Sub
 
