@@ -124,12 +124,12 @@ Partial Public Class Form1
             AUselector = 0  ' measuring in AU is off for all cases below
             ' (2) CBX Transmission is checked - Measuring in AU is of course switched off
             If CHBXmeasureTransmission.Checked Then
+                ' When AU was checked, this runs the AU handler now. That handler sends 23 with 0
+                ' and restores the ranges it cached, so the caching on the next lines stores
+                ' those and not the AU ones. The frame with 2 follows it.
+                CHBXmeasureAU.Checked = False
                 CacheMaximumRange = NUDsetMaxRange.Value
                 CacheRange = NUDsetRange.Value
-                ' When AU was checked, this runs the AU handler now. That handler sends 23 with 0
-                ' and writes CacheMaximumRange and CacheRange, just filled from the AU values,
-                ' back into the controls. The frame with 2 follows it.
-                CHBXmeasureAU.Checked = False
                 TableLayoutPanel3.Hide()
                 '
                 AUselector = 2

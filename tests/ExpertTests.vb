@@ -111,6 +111,10 @@ Public Class ExpertTests
             Assert.False(S.Find(Of CheckBox)("CHBXmeasureAU").Checked)
             Assert.Equal("%", S.Find(Of Label)("LBLUnitDisplay").Text)
             Assert.Equal(100D, S.Find(Of NumericUpDown)("NUDsetRange").Value)
+
+            S.Find(Of CheckBox)("CHBXmeasureTransmission").Checked = False
+            S.WaitFor("23:0:126:")
+            Assert.Equal(200D, S.Find(Of NumericUpDown)("NUDsetMaxRange").Value)
         End Using
     End Sub
 
