@@ -17,7 +17,7 @@ Partial Public Class Form1
 
 
         ' Every frame is "id:value:126:", built from SettingsArray1 in that order. A failing Write
-        ' jumps to the empty Catch, so the points after it are not sent and nothing is reported.
+        ' jumps to the Catch, so the points after it are not sent, and the error is shown.
         Try
             Concentration1 = (Range1 * 0.25)
             SettingsArray1 = {"24", ":", Concentration1, ":", "126", ":"}
@@ -50,6 +50,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
+            MsgBox("Cannot send to the transmitter. Original error: " & ex.Message)
 
         End Try
 

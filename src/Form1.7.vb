@@ -599,18 +599,20 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 ' The finish frame goes out after the four calibration values. If any write
-                ' throws, the frames still to come, including this one, are skipped.
+                ' throws, the frames still to come, including this one, are skipped, and the
+                ' error is shown.
                 Const sendFinishPoint As String = "33"
                 SettingsArray1 = {sendFinishPoint, Delimiter, FinishFlag, Delimiter, "126", Delimiter}
                 MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
                 SerialPort1.Write(MessageString)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
+                ' Set only when every frame above was written.
+                MarkerDataTransfered = 1
             Catch ex As Exception
                 'Catches ex as Exception and contains data
+                MsgBox("Cannot send to the transmitter. Original error: " & ex.Message)
             End Try
-            ' This is set to 1 whenever the port is open, even if a write above threw.
-            MarkerDataTransfered = 1
         End If
         If SerialPort1.IsOpen = False Then
             LBLmeasuringResult1.BackColor = Color.Red

@@ -316,6 +316,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MsgBox("Cannot send to the transmitter. Original error: " & ex.Message)
             End Try
         End If
 
