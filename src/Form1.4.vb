@@ -310,8 +310,9 @@ Partial Public Class Form1
                     LBL_ReceiveData.Show()
                     LBL_ReceiveData.Text = LBL_ReceiveDataText
                     StopByte = buffer(Bytes)
-                    ' A frame whose last byte is not 126 is refused before any field is applied.
-                    If StopByte <> 126 Then
+                    ' A value other than 126 in the last byte refuses the frame before any field is
+                    ' applied, and leaves the warning label visible.
+                    If Not StopByte = 126 Then
                         LBL_ReceiveData.Text = "Data transfer incorrect, " & vbNewLine & "please try again"
                         Exit Sub
                     End If
@@ -568,15 +569,6 @@ Partial Public Class Form1
                     NUDcleaningDelay.Value = CleaningDelay
 
                     buffer(1) = 0
-
-                    StopByte = buffer(Bytes)
-
-                    ' The last byte was checked before the fields were applied; a value other than
-                    ' 126 leaves the warning label visible.
-                    If Not StopByte = 126 Then
-                        LBL_ReceiveData.Text = "Data transfer incorrect, " & vbNewLine & "please try again"
-                        Exit Sub
-                    End If
 
                     If StopByte = 126 Then LBL_ReceiveData.Hide()
                     LBL_ReceiveData.Hide()
