@@ -10,7 +10,7 @@ Partial Public Class Form1
 #Region "Event Procedures"
     'Treatment of the events
     '----------------------------------------------------------------------------
-    Private Sub CBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
+    Private Sub CHBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
         '----------------------------------------------------------------------------
         If SerialPort1.IsOpen Then
             ' All mode switching, including showing and hiding controls, happens only while the
@@ -92,8 +92,8 @@ Partial Public Class Form1
                 SettingsArray1 = {SystemSetAU, Delimiter, AUselector, Delimiter, "126", Delimiter}
                 ' Each frame is the command code, the value and 126, each followed by the colon
                 ' delimiter.
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -186,8 +186,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const SystemSetAU As String = "23"
                 SettingsArray1 = {SystemSetAU, Delimiter, AUselector, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -226,11 +226,11 @@ Partial Public Class Form1
             Dim RawSystemSetValue As Integer = 1
             Try
                 Const Delimiter As String = ":"
-                Const SystemSetAU As String = "5"
+                Const SystemSet As String = "5"
                 ' Command 5 is sent with value 1, and only after the user confirms.
-                SettingsArray1 = {SystemSetAU, Delimiter, RawSystemSetValue, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                SettingsArray1 = {SystemSet, Delimiter, RawSystemSetValue, Delimiter, "126", Delimiter}
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -266,8 +266,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const AO_SPAN As String = "19"
                 SettingsArray1 = {AO_SPAN, Delimiter, AOspan, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -301,9 +301,9 @@ Partial Public Class Form1
                 '
                 Const AO_ZERO As String = "20"
                 SettingsArray1 = {AO_ZERO, Delimiter, AOzero, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
                 '
-                SerialPort1.Write(MessageString)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -348,8 +348,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const setAOpoint As String = "31"
                 SettingsArray1 = {setAOpoint, Delimiter, AOcalPointer, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -393,8 +393,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const setAOpoint As String = "31"
                 SettingsArray1 = {setAOpoint, Delimiter, AOcalPointer, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -428,8 +428,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const setAOrange As String = "21"
                 SettingsArray1 = {setAOrange, Delimiter, AOselector, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -461,8 +461,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const setAOrange As String = "21"
                 SettingsArray1 = {setAOrange, Delimiter, AOselector, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -503,8 +503,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const setFSO As String = "28"
                 SettingsArray1 = {setFSO, Delimiter, Range, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -536,8 +536,8 @@ Partial Public Class Form1
                 Const Delimiter As String = ":"
                 Const getParameters As String = "30"
                 SettingsArray1 = {getParameters, Delimiter, RawSystemSetValue, Delimiter, "126", Delimiter}
-                Dim MessageString As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -568,34 +568,34 @@ Partial Public Class Form1
     Private Sub CMDapplySettings_Click(sender As Object, e As EventArgs) Handles CMDapplySettings.Click
         '-----------------------------------------------------
         If SerialPort1.IsOpen Then
-            Dim MessageString As String
+            Dim Command As String
             Dim FinishFlag As Byte = 1
             Try
                 Const Delimiter As String = ":"
                 'Callibration targets on 16 bits (3 octets format)
                 Const sendRefChannelZeroSignal As String = "34"
                 SettingsArray1 = {sendRefChannelZeroSignal, Delimiter, RefChannelZeroSignal, Delimiter, "126", Delimiter}
-                MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 Const sendMeasChannelZeroSignal As String = "35"
                 SettingsArray1 = {sendMeasChannelZeroSignal, Delimiter, MeasChannelZeroSignal, Delimiter, "126", Delimiter}
-                MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 'dark currents
                 Const sendRefChannelDarkCurrent As String = "36"
                 SettingsArray1 = {sendRefChannelDarkCurrent, Delimiter, RefChDarkCurrent, Delimiter, "126", Delimiter}
-                MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 Const sendMeasChannelDarkCurrent As String = "37"
                 SettingsArray1 = {sendMeasChannelDarkCurrent, Delimiter, MeasChDarkCurrent, Delimiter, "126", Delimiter}
-                MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 ' The finish frame goes out after the four calibration values. If any write
@@ -603,8 +603,8 @@ Partial Public Class Form1
                 ' error is shown.
                 Const sendFinishPoint As String = "33"
                 SettingsArray1 = {sendFinishPoint, Delimiter, FinishFlag, Delimiter, "126", Delimiter}
-                MessageString = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(MessageString)
+                Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 ' Set only when every frame above was written.

@@ -382,7 +382,7 @@ Partial Public Class Form1
                     MaximumRangeLowByte = buffer(18)
                     MaximumRange = (&H100 * MaximumRangeLowByte) Or MaximumRangeHighByte
                     MaximumRange = MaximumRange / 10
-                    ' When the value differs, this raises NUDsetMaxRange_ValueChanged_1, which
+                    ' When the value differs, this raises NUDsetMaxRange_ValueChanged, which
                     ' clamps the range control and writes command 6 back to the device. It runs
                     ' before the range from bytes 2 and 3 is loaded, so that clamp does not cut
                     ' the range set further down.
@@ -698,7 +698,7 @@ Partial Public Class Form1
     ''' within a fifth of it, then sends it. Assigning Value here raises this handler again when the
     ''' value changes.
     ''' </summary>
-    Private Sub NUDsetMaxRange_ValueChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles NUDsetMaxRange.ValueChanged
+    Private Sub NUDsetMaxRange_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NUDsetMaxRange.ValueChanged
         Dim TransferSetting As String
         ' With the port closed none of the limits are applied and nothing is sent.
         If Not SerialPort1.IsOpen Then

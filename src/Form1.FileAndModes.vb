@@ -181,14 +181,14 @@ Partial Public Class Form1
 
             End Try
 
-            Dim CommandString As String
+            Dim Command As String
             Try
 
                 ' Command frame is code, value, 126, each followed by ":". For example,
                 ' MaxRangeInAU = 5 gives "32:5:126:".
                 SettingsArray1 = {32, ":", MaxRangeInAU, ":", 126, ":"}
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -233,9 +233,9 @@ Partial Public Class Form1
                 ' its previous value and that value is sent again. Selecting this button sends
                 ' "29:1:126:".
                 SettingsArray1 = {29, ":", MeasuringMode, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -288,9 +288,9 @@ Partial Public Class Form1
                 ' Selecting this button sends "29:2:126:". Unchecking it resends the current
                 ' MeasuringMode.
                 SettingsArray1 = {29, ":", MeasuringMode, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -347,9 +347,9 @@ Partial Public Class Form1
                 ' Selecting this button sends "29:3:126:". Unchecking it resends the current
                 ' MeasuringMode.
                 SettingsArray1 = {29, ":", MeasuringMode, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -387,9 +387,9 @@ Partial Public Class Form1
 
                 ' For 2 mA the frame is "22:2:126:".
                 SettingsArray1 = {22, ":", AOonError, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -424,9 +424,9 @@ Partial Public Class Form1
 
                 ' For 20 mA the frame is "22:20:126:".
                 SettingsArray1 = {22, ":", AOonError, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
@@ -461,9 +461,9 @@ Partial Public Class Form1
 
                 ' For 22 mA the frame is "22:22:126:".
                 SettingsArray1 = {22, ":", AOonError, ":", 126, ":"}
-                Dim CommandString As String
-                CommandString = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
-                SerialPort1.Write(CommandString)
+                Dim Command As String
+                Command = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 

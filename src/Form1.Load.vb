@@ -268,7 +268,7 @@ These value represents the absorption of your calibration sample."
 if you click to the -read sample ...- button left hand from these field.
 You can edit these value using the arrow keys or by direct input using the keyboard.
 These value represents the absorption of your calibration sample."
-            CBXmeasureAUText = "Switches measuring system to raw readings in absorption units (AU).
+            CHBXmeasureAUText = "Switches measuring system to raw readings in absorption units (AU).
 
 Take notice:
 The measurement in absorption units (AU) are physically determined units for detecting light absorption,
@@ -324,7 +324,7 @@ The maximum cleaning duration is 600 seconds."
             NUDcleaningDelayText = "Set delay of the measurement start after cleaning (Sec.).
 The maximum delay is 600 seconds."
             RDBcleaningText = "Specifies relay No. 2 as control relay for a cleaning cycle."
-            RDBsysFailText = "Specifies relay no.2 for fault indication."
+            RDBSysFailText = "Specifies relay no.2 for fault indication."
             CMDeraseEEpromText = "Take notice:
 Push Button -Apply Settings to Transmitter- in menu -Basic Settings- after erasing EEproms!
 Otherwise the Transmitter will loose it's Settings after Restart / Reset. Erasing takes about 10 seconds"
@@ -524,7 +524,7 @@ Dieser Wert stellt die physikalische Absorption Ihrer Kalibrierprobe dar."
 wenn Sie auf die Schaltfläche -Lese Probe...- links neben diesem Feld klicken.
 Sie können diese Werte mit den Pfeiltasten oder durch direkte Eingabe über die Tastatur bearbeiten.
 Dieser Wert stellt die physikalische Absorption Ihrer Kalibrierprobe dar."
-            CBXmeasureAUText = "Umschalten des Messsystem auf Rohwerte in Absorptionseinheiten (AU).
+            CHBXmeasureAUText = "Umschalten des Messsystem auf Rohwerte in Absorptionseinheiten (AU).
 
 Hinweis:
 Die Messung in Absorptionseinheiten (AU) eine physikalisch bestimmte Einheit zum Erfassen der Lichtabsorption,
@@ -580,7 +580,7 @@ Die maximale Reinigungsdauer beträgt 600 Sekunden."
             NUDcleaningDelayText = "Verzögerung des Messbeginns nach der Reinigung einstellen (Sec.).
 Die maximale Verzögerung beträgt 600 Sekunden."
             RDBcleaningText = "Spezifiziert Relais Nr.2 als Steuerungrelais für einen Reinigungszyklus."
-            RDBsysFailText = "Spezifiziert Relais Nr.2 zur Fehlermeldung."
+            RDBSysFailText = "Spezifiziert Relais Nr.2 zur Fehlermeldung."
             CMDeraseEEpromText = "Hinweis:
 Betätigen Sie nach dem löschen des EEproms die Schaltfläche -Schreibe Einstellungen in Messverstärker- im Menü -Grundeinstellungen!
 Sonst verliert der Messverstärker nach einem Neustart / Reset seine Einstellungen. Der Löschvorgang dauert ca. 10 Sekunden"
@@ -778,7 +778,7 @@ Cette valeur représente l'absorption physique de votre échantillon de calibrat
 si vous cliquez sur le bouton -Lire échantillon...- situé à gauche de ce champ.
 Vous pouvez éditer ces valeurs à l'aide des flèches ou en les saisissant directement depuis le clavier.
 Cette valeur représente l'absorption physique de votre échantillon de calibration."
-            CBXmeasureAUText = "Commutation du système de mesure sur les valeurs brutes en unités d'absorption (AU).
+            CHBXmeasureAUText = "Commutation du système de mesure sur les valeurs brutes en unités d'absorption (AU).
 
 Note :
 La mesure en unités d'absorption (AU) est une unité déterminée physiquement pour mesurer l'absorption lumineuse,
@@ -835,7 +835,7 @@ Le temps de nettoyage maximum est de 600 secondes."
             NUDcleaningDelayText = "Réglage du retard du début de la mesure après le nettoyage (Sec.).
 Le délai maximum est de 600 secondes."
             RDBcleaningText = "Spécifier le relais n° 2 comme relais de contrôle pour un cycle de nettoyage."
-            RDBsysFailText = "Spécifier le relais n°2 pour l'indication des défauts."
+            RDBSysFailText = "Spécifier le relais n°2 pour l'indication des défauts."
             CMDeraseEEpromText = "Note :
 Appuyez sur le bouton -Ecrire les réglages dans le transmetteur de mesure- dans le menu -Réglages de base- après avoir effacé EEproms !
 Sinon, l'émetteur perdra ses réglages après le redémarrage/réinitialisation. L'effacement prend environ 10 secondes."
@@ -1032,7 +1032,7 @@ Este valor representa la absorción física de la muestra de calibración."
 si hace clic en el botón -Leer muestra...- a la izquierda de este campo.
 Puede editar estos valores utilizando las teclas de flecha o introduciéndolos directamente desde el teclado.
 Este valor representa la absorción física de la muestra de calibración."
-            CBXmeasureAUText = "Conmutación del sistema de medición a valores brutos en unidades de absorción (AU).
+            CHBXmeasureAUText = "Conmutación del sistema de medición a valores brutos en unidades de absorción (AU).
 
 Nota:
 La medición en unidades de absorción (AU) es una unidad determinada físicamente para medir la absorción de la luz,
@@ -1088,7 +1088,7 @@ El tiempo máximo de limpieza es de 600 segundos."
             NUDcleaningDelayText = "Ajustar el retraso del inicio de la medición después de la limpieza (Sec.).
 El retraso máximo es de 600 segundos."
             RDBcleaningText = "Especifica el relé Nº 2 como un relé de control para un ciclo de limpieza."
-            RDBsysFailText = "Especifica el relé nº 2 para la indicación de fallos."
+            RDBSysFailText = "Especifica el relé nº 2 para la indicación de fallos."
             CMDeraseEEpromText = "Nota:
 Pulsar el botón -Aplicar la configuración al transmisor de medició- en el menú -Ajustes básicos- después de borrar los EEproms!
 De lo contrario el transmisor perderá sus ajustes después de reiniciar / resetear. El borrado tarda unos 10 segundos"
@@ -1285,7 +1285,7 @@ Questo valore rappresenta l'assorbimento fisico del campione di calibrazione."
 se si fa clic sul pulsante -Leggi campione....- a sinistra di questo campo.
 È possibile modificare questi valori utilizzando i tasti freccia o inserendoli direttamente dalla tastiera.
 Questo valore rappresenta l'assorbimento fisico del campione di calibrazione."
-            CBXmeasureAUText = "Commutazione del sistema di misura su valori grezzi in unità di assorbimento (AU).
+            CHBXmeasureAUText = "Commutazione del sistema di misura su valori grezzi in unità di assorbimento (AU).
 
 Nota:
 La misurazione in unità di assorbimento (AU) è un'unità determinata fisicamente per misurare l'assorbimento della luce,
@@ -1340,7 +1340,7 @@ Il tempo massimo di pulizia è di 600 secondi."
             NUDcleaningDelayText = "Impostare il ritardo dell'inizio della misura dopo la pulizia (Sec.).
 Il ritardo massimo è di 600 secondi."
             RDBcleaningText = "Specifica il relè n. 2 come relè di controllo per un ciclo di pulizia."
-            RDBsysFailText = "Specifica il relè n. 2 per l'indicazione di guasto."
+            RDBSysFailText = "Specifica il relè n. 2 per l'indicazione di guasto."
             CMDeraseEEpromText = "Attenzione:
 Premere il pulsante -Trasferire le impostazioni sul trasmettitore misura- nel menu -Impostazioni di base- dopo aver cancellato gli EEproms!
 Altrimenti il trasmettitore perderà le sue impostazioni dopo il riavvio/reset. La cancellazione richiede circa 10 secondi"
@@ -1537,7 +1537,7 @@ Deze waarde vertegenwoordigt de fysieke absorptie van uw kalibratiemonster."
 als u op de -Lees monster....-knop aan de linkerkant van dit veld klikt.
 U kunt deze waarden bewerken met de pijltjestoetsen of door ze rechtstreeks via het toetsenbord in te voeren.
 Deze waarde vertegenwoordigt de fysieke absorptie van uw kalibratiemonster."
-            CBXmeasureAUText = "Omschakelen van het meetinstrument naar ruwe waarden in absorptie-eenheden (AU).
+            CHBXmeasureAUText = "Omschakelen van het meetinstrument naar ruwe waarden in absorptie-eenheden (AU).
 
 Opmerking:
 De meting in absorptie-eenheden (AU) is een fysisch bepaalde eenheid voor het meten van de lichtabsorptie,
@@ -1593,7 +1593,7 @@ De maximale reinigingstijd is 600 seconden."
             NUDcleaningDelayText = "Stel de startvertraging van de meting na de reiniging in (Sec.).
 De maximale vertraging is 600 seconden."
             RDBcleaningText = "Specificeert relais nr. 2 als stuurrelais voor een reinigingscyclus."
-            RDBsysFailText = "Specificeert relais nr. 2 voor storingsindicatie."
+            RDBSysFailText = "Specificeert relais nr. 2 voor storingsindicatie."
             CMDeraseEEpromText = "Opmerking:
 Druk op de knop -Schrijf basisinstellingen in de meetversterker- in het menu -Basisinstellingen- na het wissen van EEproms!
 Anders verliest de Meetversterker zijn Instellingen na Herstart / Reset. Wissen duurt ongeveer 10 seconden"
@@ -1641,9 +1641,7 @@ de pijltjestoetsen of door directe invoer met het toetsenbord"
             .SetToolTip(NUDsample2, NUDsample2Text)
             .SetToolTip(NUDsample3, NUDsample3Text)
             .SetToolTip(NUDsample4, NUDsample4Text)
-            ' The control is CHBXmeasureAU, but the string member is CBXmeasureAUText. Rename both
-            ' together or leave both as they are.
-            .SetToolTip(CHBXmeasureAU, CBXmeasureAUText)
+            .SetToolTip(CHBXmeasureAU, CHBXmeasureAUText)
             .SetToolTip(RDBSingleWavelenght, RDBSingleWavelenghtText)
             .SetToolTip(RDBdualWavelength, RDBdualWavelengthText)
             .SetToolTip(RDBscatteredLight, RDBscatteredLightText)
@@ -1660,9 +1658,7 @@ de pijltjestoetsen of door directe invoer met het toetsenbord"
             ' the panel's own surface, not over child controls that have no tooltip of their own.
             .SetToolTip(TableLayoutPanel7, TableLayoutPanel7Text)
             .SetToolTip(CHBXmeasureTransmission, CHBXmeasureTransmissionText)
-            ' RDBSysFail takes RDBsysFailText, which differs in the case of one letter. Visual
-            ' Basic names are case-insensitive, but searches may miss one of them.
-            .SetToolTip(RDBSysFail, RDBsysFailText)
+            .SetToolTip(RDBSysFail, RDBSysFailText)
             .SetToolTip(RDBcleaning, RDBcleaningText)
             .SetToolTip(NUDcleaningDelay, NUDcleaningDelayText)
             .SetToolTip(NUDcleaningIntervall, NUDcleaningIntervallText)

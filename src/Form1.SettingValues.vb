@@ -21,30 +21,30 @@ Partial Public Class Form1
         Try
             Concentration1 = (Range1 * 0.25)
             SettingsArray1 = {"24", ":", Concentration1, ":", "126", ":"}
-            Dim ch14 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-            SerialPort1.Write(ch14)
+            Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+            SerialPort1.Write(Command)
             ' DTR and RTS are raised after each frame has been handed to the port.
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
 
             Concentration2 = (Range1 * 0.6)
             SettingsArray1 = {"25", ":", Concentration2, ":", "126", ":"}
-            ch14 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-            SerialPort1.Write(ch14)
+            Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+            SerialPort1.Write(Command)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
 
             Concentration3 = (Range1 * 0.85)
             SettingsArray1 = {"26", ":", Concentration3, ":", "126", ":"}
-            ch14 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-            SerialPort1.Write(ch14)
+            Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+            SerialPort1.Write(Command)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
 
             Concentration4 = (Range1 * 1.0)
             SettingsArray1 = {"27", ":", Concentration4, ":", "126", ":"}
-            ch14 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-            SerialPort1.Write(ch14)
+            Command = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+            SerialPort1.Write(Command)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
 
@@ -63,58 +63,58 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Update_ReadButtonLanguage()
 
-        Dim ProcessingResolution9 As Integer
-        Dim MaximumRange9 As Integer
+        Dim ConcentrationPoint As Integer
+        Dim RoundedMaximumRange As Integer
 
         ' CInt rounds half to even. A range of 10 gives 2, 6, 8 and 10, because 8.5 rounds to 8. A
         ' range of 5 gives 1, 3, 4 and 5.
-        MaximumRange9 = CInt(MaximumRange)
+        RoundedMaximumRange = CInt(MaximumRange)
 
-        If MaximumRange9 < 5 Then MaximumRange9 = 5
+        If RoundedMaximumRange < 5 Then RoundedMaximumRange = 5
 
         ' LanguagePointerII is compared as a string from "1" to "6". Any other value leaves the
         ' captions and the concentration fields unchanged.
         If LanguagePointerII = "1" Then
 
             CMDsystemSet.Text = "Read Zero Sample"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "Read Sample 1"
             ' Assigning a Value outside the control's Minimum..Maximum throws, so NUD_Conc1..4
             ' must allow values up to MaximumRange.
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "Read Sample 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "Read Sample 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "Read Sample 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
         End If
 
         If LanguagePointerII = "2" Then
 
             CMDsystemSet.Text = "Lese Nullpunkt"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "Lese Probe 1"
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "Lese Probe 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "Lese Probe 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "Lese Probe 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
 
         End If
@@ -123,21 +123,21 @@ Partial Public Class Form1
 
 
             CMDsystemSet.Text = "Lecture du zéro"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "Lire échantillon 1"
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "Lire échantillon 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "Lire échantillon 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "Lire échantillon 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
         End If
 
@@ -145,21 +145,21 @@ Partial Public Class Form1
 
 
             CMDsystemSet.Text = "Leer muestra cero"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "Leer muestra 1"
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "Leer muestra 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "Leer muestra 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "Leer muestra 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
         End If
 
@@ -167,21 +167,21 @@ Partial Public Class Form1
 
 
             CMDsystemSet.Text = "Leggere punto zero"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "Leggere campione 1"
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "Leggere campione 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "Leggere campione 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "Leggere campione 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
         End If
 
@@ -189,21 +189,21 @@ Partial Public Class Form1
 
 
             CMDsystemSet.Text = "Lees het nulpunt"
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.25)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.25)
             CMDreadSample1.Text = "lees monster 1"
-            NUD_Conc1.Value = ProcessingResolution9
+            NUD_Conc1.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.6)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.6)
             CMDreadSample2.Text = "lees monster 2"
-            NUD_Conc2.Value = ProcessingResolution9
+            NUD_Conc2.Value = ConcentrationPoint
 
-            ProcessingResolution9 = CInt(MaximumRange9 * 0.85)
+            ConcentrationPoint = CInt(RoundedMaximumRange * 0.85)
             CMDreadSample3.Text = "lees monster 3"
-            NUD_Conc3.Value = ProcessingResolution9
+            NUD_Conc3.Value = ConcentrationPoint
 
-            ProcessingResolution9 = MaximumRange9
+            ConcentrationPoint = RoundedMaximumRange
             CMDreadSample4.Text = "lees monster 4"
-            NUD_Conc4.Value = ProcessingResolution9
+            NUD_Conc4.Value = ConcentrationPoint
 
         End If
 
@@ -223,8 +223,8 @@ Partial Public Class Form1
 
             Try
                 SettingsArray1 = {"7", ":", Damping, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -262,8 +262,8 @@ Partial Public Class Form1
 
             Try
                 SettingsArray1 = {"8", ":", Offset, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -297,8 +297,8 @@ Partial Public Class Form1
             Gain = NUDgain.Value * 1000
             Try
                 SettingsArray1 = {"9", ":", Gain, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
                 Gain = NUDgain.Value / 1000
@@ -334,8 +334,8 @@ Partial Public Class Form1
 
             Try
                 SettingsArray1 = {"10", ":", Setpoint, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -367,8 +367,8 @@ Partial Public Class Form1
             Hysterese = Hysterese * 100
             Try
                 SettingsArray1 = {"11", ":", Hysterese, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -395,8 +395,8 @@ Partial Public Class Form1
             GainLampVoltage = CInt(NUDlampVoltage.Value)
             Try
                 SettingsArray1 = {"16", ":", GainLampVoltage, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -427,8 +427,8 @@ Partial Public Class Form1
             GainMeasChSignal = CByte(NUDadjustMeasChSignal.Value)
             Try
                 SettingsArray1 = {"17", ":", GainMeasChSignal, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -458,8 +458,8 @@ Partial Public Class Form1
             GainRefChSignal = CByte(NUDadjustRefChSignal.Value)
             Try
                 SettingsArray1 = {"18", ":", GainRefChSignal, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -490,8 +490,8 @@ Partial Public Class Form1
             If Sample1 > 65000 Then Sample1 = 65000
             Try
                 SettingsArray1 = {"12", ":", Sample1, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -536,8 +536,8 @@ Partial Public Class Form1
             If Sample2 > 65000 Then Sample2 = 65000
             Try
                 SettingsArray1 = {"13", ":", Sample2, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -579,8 +579,8 @@ Partial Public Class Form1
             If Sample3 > 65000 Then Sample3 = 65000
             Try
                 SettingsArray1 = {"14", ":", Sample3, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -622,8 +622,8 @@ Partial Public Class Form1
             If Sample4 > 65000 Then Sample4 = 65000
             Try
                 SettingsArray1 = {"15", ":", Sample4, ":", "126", ":"}
-                Dim ch6 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
-                SerialPort1.Write(ch6)
+                Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
@@ -661,7 +661,7 @@ Partial Public Class Form1
     ''' Passwort only takes the box text when Enter is pressed, but both checks run on every key.
     ''' The box and Passwort are cleared after a match, so later keys do not match again.
     ''' </summary>
-    Public Sub X(sender As Object, e As KeyEventArgs) Handles TBXfactoryAccessCode.KeyDown
+    Public Sub TBXfactoryAccessCode_KeyDown(sender As Object, e As KeyEventArgs) Handles TBXfactoryAccessCode.KeyDown
         If (e.KeyCode = Keys.Enter) Then Passwort = TBXfactoryAccessCode.Text
         ' This code shows only the calibration menu button.
         If Passwort = "1212" Then

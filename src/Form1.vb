@@ -185,7 +185,7 @@ Partial Public Class Form1
     Dim NUDsample2Text As String
     Dim NUDsample3Text As String
     Dim NUDsample4Text As String
-    Dim CBXmeasureAUText As String
+    Dim CHBXmeasureAUText As String
     Dim RDBSingleWavelenghtText As String
     Dim RDBdualWavelengthText As String
     Dim RDBscatteredLightText As String
@@ -222,7 +222,7 @@ Partial Public Class Form1
     Dim CleaningDelayHighByte As Byte
     Dim CleaningDelayLowByte As Byte
     Dim RDBcleaningText As String
-    Dim RDBsysFailText As String
+    Dim RDBSysFailText As String
     Dim NUDcleaningIntervallText As String
     Dim NUDcleaningDurationText As String
     Dim NUDcleaningDelayText As String
