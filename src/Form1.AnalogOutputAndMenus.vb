@@ -2,8 +2,6 @@ Option Explicit On
 Imports System.Math
 Imports System
 
-Imports TURBIsmart_Config_200.Form1
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -15,7 +13,7 @@ Partial Public Class Form1
         If SerialPort1.IsOpen Then
             ' All mode switching, including showing and hiding controls, happens only while the
             ' port is open. With the port closed, only the label colours below change.
-            If CDbl(MaximumRange) < 0.1 Then MaximumRange = 0.1D
+            If MaximumRange < 0.1 Then MaximumRange = 0.1D
             AUselector = 0
             If CHBXmeasureAU.Checked Then
                 ' When the transmission box was checked, clearing it runs its handler first. That
@@ -255,7 +253,7 @@ Partial Public Class Form1
         '--------------------------------------------
         If SerialPort1.IsOpen Then
             '
-            If CDbl(NUD_AOspan.Value) < 0.75 Then
+            If NUD_AOspan.Value < 0.75 Then
                 ' Assigning Value raises this handler again, so the clamped span of 750 is sent by
                 ' the nested call and once more by this one.
                 NUD_AOspan.Value = 0.75D
@@ -336,8 +334,8 @@ Partial Public Class Form1
         If CBXsetAO_4mA.Checked Then
             ' Clearing a checked 20 mA box runs its handler, which sends 31 with 0 before this
             ' handler sends 31 with 4.
-            CBXsetAO_20mA.Checked = (False)
-            ChBX_AOtest.Checked = (False)
+            CBXsetAO_20mA.Checked = False
+            ChBX_AOtest.Checked = False
             NUD_AOtestValue.Hide()
         End If
         If SerialPort1.IsOpen Then
@@ -381,8 +379,8 @@ Partial Public Class Form1
         If CBXsetAO_20mA.Checked Then
             ' Clearing a checked 4 mA box likewise sends 31 with 0 before the 20 mA point goes
             ' out.
-            CBXsetAO_4mA.Checked = (False)
-            ChBX_AOtest.Checked = (False)
+            CBXsetAO_4mA.Checked = False
+            ChBX_AOtest.Checked = False
             NUD_AOtestValue.Hide()
         End If
         '
@@ -493,7 +491,7 @@ Partial Public Class Form1
             Range = NUDsetRange.Value
             ' Hysteresis may be at most a fifth of the range, so a range of 50 allows 10. Lowering
             ' Maximum also pulls a larger NUDhysterese value down to it.
-            NUDhysterese.Maximum = CDbl(Range) * 0.2
+            NUDhysterese.Maximum = Range * 0.2
             NUDsetpoint.Maximum = Range
             LBLRange3.Text = "0 - " & Range
             ' From here on Range holds tenths, so 12.5 is sent as 125. Anything reading Range

@@ -124,7 +124,6 @@ Partial Public Class Form1
                 End If
                 Dim i, Bytes As Integer
                 Dim d As Decimal
-                Dim ReceivedMeasuringValueHighByte, ReceivedMeasuringValueLowByte, ReceivedMeasuringValueLowByte2, ReceivedMeasuringValueLowByte3 As Byte
 
                 Bytes = SerialPort1.BytesToRead
                 ' Received bytes are stored from index 1, so buffer(n) is the n-th byte of the
@@ -149,11 +148,6 @@ Partial Public Class Form1
                     If buffer(1) <> "94" And buffer(1) <> "35" Then
                         'measuring values ******************************************************************
 
-                        ReceivedMeasuringValueHighByte = buffer(2)
-                        ReceivedMeasuringValueLowByte = buffer(3)
-                        ReceivedMeasuringValueLowByte2 = buffer(4)
-                        ReceivedMeasuringValueLowByte3 = buffer(5)
-
                         ' BitConverter reads bytes 2 to 5 in the machine's byte order,
                         ' little-endian on x86 and x64 PCs, so byte 2 is the least significant.
                         ' The value is in hundredths: bytes 39 30 00 00 hex give 12345, shown as
@@ -163,7 +157,7 @@ Partial Public Class Form1
                         ReceivedMeasuringValueII = Convert.ToDouble(d) 'not divided by 100
 
                         'Ueber den Eingang der Daten wird immer der Messwert (Receive Measuring) angezeigt.
-                        LBLmeasuringResult1.Text = CDec(d / 100)
+                        LBLmeasuringResult1.Text = d / 100
 
                         If AUselector = 0 Then
                             LBLUnitDisplay.Text = UnitComplete
@@ -210,7 +204,7 @@ Partial Public Class Form1
                         If MeasuringMode < 3 Then LBLrawReadingDisplay.Text = ReceivedRawMeasuringValue & " AU"
                         If MeasuringMode = 3 Then LBLrawReadingDisplay.Text = ReceivedRawMeasuringValue & " div"
 
-                        LBLmeasuringResult2AU.Text = CDec(d / 100)
+                        LBLmeasuringResult2AU.Text = d / 100
 
                         ReceivedRawRefChSignalHighByte = buffer(10)
                         ReceivedRawRefChSignalLowByte = buffer(11)
@@ -296,13 +290,9 @@ Partial Public Class Form1
                         LBLmaxRangeAU.Text = MaxRangeInAU
                         buffer(1) = 0
 
-                        Dim i1 As Byte
-                        i1 = buffer(12)
-
                         ' A 1 in byte 12 hides the system set label; any other value leaves it as
                         ' it is.
-                        If i1 = 1 Then LBL_SystemSetHide.Hide()
-                        i1 = 0
+                        If buffer(12) = 1 Then LBL_SystemSetHide.Hide()
                         Exit Sub
 
                     End If
@@ -338,7 +328,7 @@ Partial Public Class Form1
                     ' Assigning a NumericUpDown a value outside its Minimum and Maximum throws.
                     ' The empty Catch then ends the handler, so every field after the failing one
                     ' keeps its previous value.
-                    NUDdamp.Value = CInt(Damping)
+                    NUDdamp.Value = Damping
                     LBLDamp3.Text = Damping
 
                     'offset*******************************************************************************
@@ -469,18 +459,18 @@ Partial Public Class Form1
 
                     'gain meas channel *************************************************************************
                     GainMeasChSignal = buffer(37)
-                    NUDadjustMeasChSignal.Value = CInt(GainMeasChSignal)
+                    NUDadjustMeasChSignal.Value = GainMeasChSignal
 
 
                     'gain ReferenzCh****************************************************************************
                     GainRefChSignal = buffer(38)
-                    NUDadjustRefChSignal.Value = CInt(GainRefChSignal)
+                    NUDadjustRefChSignal.Value = GainRefChSignal
 
                     'gain Lampenversorgung*******************************************************************
                     GainLampVoltageHighByte = buffer(39)
                     GainLampVoltageLowByte = buffer(40)
                     GainLampVoltage = (&H100 * GainLampVoltageLowByte) Or GainLampVoltageHighByte
-                    NUDlampVoltage.Value = CInt(GainLampVoltage)
+                    NUDlampVoltage.Value = GainLampVoltage
 
                     'Analog Output Zero***********************************************************************
                     AOzero = buffer(41)
@@ -570,7 +560,6 @@ Partial Public Class Form1
 
                     buffer(1) = 0
 
-                    If StopByte = 126 Then LBL_ReceiveData.Hide()
                     LBL_ReceiveData.Hide()
                 End If
             End If

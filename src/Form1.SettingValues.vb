@@ -291,7 +291,7 @@ Partial Public Class Form1
     Private Sub NUDgain_ValueChanged(sender As Object, e As EventArgs) Handles NUDgain.ValueChanged
 
         If SerialPort1.IsOpen = True Then
-            If CDbl(NUDgain.Value) < 0.5 Then NUDgain.Value = 0.5D
+            If NUDgain.Value < 0.5 Then NUDgain.Value = 0.5D
             If NUDgain.Value > 2 Then NUDgain.Value = 2
             ' Frame 9 carries gain times 1000, so 0.5 is sent as 500 and 2 as 2000.
             Gain = NUDgain.Value * 1000
@@ -329,7 +329,7 @@ Partial Public Class Form1
 
         If SerialPort1.IsOpen = True Then
             Setpoint = NUDsetpoint.Value
-            LBLSetpt3.Text = CStr(Setpoint)
+            LBLSetpt3.Text = Setpoint
             Setpoint = Setpoint * 10
 
             Try
@@ -363,7 +363,7 @@ Partial Public Class Form1
     Private Sub NUDhysterese_ValueChanged(sender As Object, e As EventArgs) Handles NUDhysterese.ValueChanged
         If SerialPort1.IsOpen = True Then
             Hysterese = NUDhysterese.Value
-            LBLHyst3.Text = CStr(Hysterese)
+            LBLHyst3.Text = Hysterese
             Hysterese = Hysterese * 100
             Try
                 SettingsArray1 = {"11", ":", Hysterese, ":", "126", ":"}

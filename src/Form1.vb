@@ -5,7 +5,6 @@ Partial Public Class Form1
     'Program to configure TURBIsmart transmitter
 #Region "declarations"
 
-    Public a()
     ''' <summary>
     ''' Dim on a class field makes it Private to Form1. Only the Public and Friend members are
     ''' reachable from elsewhere in the assembly.
