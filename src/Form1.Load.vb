@@ -1669,8 +1669,6 @@ de pijltjestoetsen of door directe invoer met het toetsenbord"
             .SetToolTip(CMDreturnHardwareSettings, CMDreturnHardwareSettingsText)
         End With
 
-        ' CByte converts at run time, and values 1 to 6 pass unchanged. A LanguagePointer outside
-        ' 0 to 255 raises OverflowException here, and nothing in this handler catches it.
         LanguagePointerII = CByte(Start.LanguagePointer)
 
         ' This step runs last, so a failure here comes after the captions and tooltips are already

@@ -9,9 +9,6 @@ Partial Public Class Form1
     Private AUselector As Byte = 0
     Private MerkerButtonGetSetting As Byte = 0
     Private MarkerDataSafed As Byte = 0
-    ''' <summary>
-    ''' Declared as Object, so Option Strict On requires explicit conversion before comparisons.
-    ''' </summary>
     Private MarkerDataTransfered As Object = 0
 
     Public Sub New()

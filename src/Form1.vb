@@ -5,19 +5,11 @@ Partial Public Class Form1
     'Program to configure TURBIsmart transmitter
 #Region "declarations"
 
-    ''' <summary>
-    ''' Dim on a class field makes it Private to Form1. Only the Public and Friend members are
-    ''' reachable from elsewhere in the assembly.
-    ''' </summary>
     Dim CalibrationPointer As Integer
     Dim MaximumRange As Decimal
     Dim Range As Decimal
     Dim Range1 As Integer
     Dim MaxRangeInAU As Decimal
-    ''' <summary>
-    ''' A Byte holds only 0 to 255. With VB's default overflow checking, assigning a larger or
-    ''' negative number throws OverflowException instead of wrapping.
-    ''' </summary>
     Dim Damping As Byte
     Dim Offset As Decimal
     Dim Setpoint As Decimal
@@ -32,10 +24,6 @@ Partial Public Class Form1
     Dim HighByteOffset As Byte
     Dim LowByteHysterese As Byte
     Dim HighByteHysterese As Byte
-    ''' <summary>
-    ''' Numeric fields start at zero. A value shown before anything has been received or set reads
-    ''' as 0, not as blank.
-    ''' </summary>
     Dim ReceivedMeasuringValue As Decimal
     Dim ReceivedMeasuringValueII As Double
     Dim ReceivedRawMeasuringValue As Decimal
@@ -72,10 +60,6 @@ Partial Public Class Form1
     Dim Concentration2 As Decimal
     Dim Concentration3 As Decimal
     Dim Concentration4 As Decimal
-    ''' <summary>
-    ''' An array field declared without bounds is Nothing until it is assigned or ReDim'd. Indexing
-    ''' it earlier throws NullReferenceException.
-    ''' </summary>
     Dim SettingsArray1() As String
     Dim Gain As Decimal
     Dim GainMeasChSignal As Byte
@@ -146,10 +130,6 @@ Partial Public Class Form1
     Dim GainLampVoltageLowByte As Byte
     Dim AOspanHighByte As Byte
     Dim AOspanLowByte As Byte
-    ''' <summary>
-    ''' These String fields are Nothing until assigned. VB concatenation treats Nothing as an empty
-    ''' string, but calling a member such as Length on one throws.
-    ''' </summary>
     Dim ExitText As String
     Dim LBL_ReceiveDataText As String
     Dim LBL_SystemSetHideText As String
@@ -249,10 +229,6 @@ Partial Public Class Form1
     Friend WithEvents CMDreturnHardwareSettings As Button
     Friend WithEvents TableLayoutPanel9 As TableLayoutPanel
     Friend WithEvents TableLayoutPanel10 As TableLayoutPanel
-    ''' <summary>
-    ''' Check boxes do not exclude each other the way radio buttons in one container do. The on and
-    ''' off boxes for a relay can therefore both be checked, or both cleared, at the same time.
-    ''' </summary>
     Friend WithEvents ChBX_Rel_2_on As CheckBox
     Friend WithEvents ChBX_Rel_2_off As CheckBox
     Friend WithEvents ChBX_Rel_1_on As CheckBox
