@@ -529,11 +529,11 @@ Partial Public Class Form1
         ' The receive label is shown even with the port closed, but the request frame (30) goes
         ' out only when the port is open.
         If SerialPort1.IsOpen Then
-            Dim RawSystemSetValue As Integer = 1
+            Dim GetParametersValue As Integer = 1
             Try
                 Const Delimiter As String = ":"
                 Const getParameters As String = "30"
-                SettingsArray1 = {getParameters, Delimiter, RawSystemSetValue, Delimiter, "126", Delimiter}
+                SettingsArray1 = {getParameters, Delimiter, GetParametersValue, Delimiter, "126", Delimiter}
                 Dim Command As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
                 SerialPort1.Write(Command)
                 SerialPort1.DtrEnable = True

@@ -618,9 +618,6 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    'Required by the Windows Form Designer
-
-
 #End Region
 
 End Class
