@@ -192,13 +192,13 @@ Partial Public Class Form1
                             LBLalarmStatus.ForeColor = Color.Black
                         End If
 
-                        ReceivedRawMeasuringValueHighByte = buffer(6)
-                        ReceivedRawMeasuringValueLowByte = buffer(7)
-                        ' Two-byte fields in this frame are little-endian, whatever the variable
-                        ' names say: the byte at the higher index is multiplied by 256. Bytes 6
-                        ' and 7 of E8 03 hex give 1000, shown as 1 AU.
-                        ReceivedRawMeasuringValue = (&H100 * ReceivedRawMeasuringValueLowByte) Or
-                        ReceivedRawMeasuringValueHighByte
+                        ReceivedRawMeasuringValueLowByte = buffer(6)
+                        ReceivedRawMeasuringValueHighByte = buffer(7)
+                        ' Two-byte fields in this frame are little-endian: the byte at the higher
+                        ' index is multiplied by 256. Bytes 6 and 7 of E8 03 hex give 1000, shown
+                        ' as 1 AU.
+                        ReceivedRawMeasuringValue = (&H100 * ReceivedRawMeasuringValueHighByte) Or
+                        ReceivedRawMeasuringValueLowByte
                         ReceivedRawMeasuringValue = ReceivedRawMeasuringValue / 1000
 
                         If MeasuringMode < 3 Then LBLrawReadingDisplay.Text = ReceivedRawMeasuringValue & " AU"
@@ -206,27 +206,27 @@ Partial Public Class Form1
 
                         LBLmeasuringResult2AU.Text = d / 100
 
-                        ReceivedRawRefChSignalHighByte = buffer(10)
-                        ReceivedRawRefChSignalLowByte = buffer(11)
-                        ReceivedRawRefChSignal = (&H100 * ReceivedRawRefChSignalLowByte) Or
-                        ReceivedRawRefChSignalHighByte
+                        ReceivedRawRefChSignalLowByte = buffer(10)
+                        ReceivedRawRefChSignalHighByte = buffer(11)
+                        ReceivedRawRefChSignal = (&H100 * ReceivedRawRefChSignalHighByte) Or
+                        ReceivedRawRefChSignalLowByte
 
                         LBLsignalCh2.Text = "Signal CH2: " & ReceivedRawRefChSignal
                         LBLch2Signal.Text = "Signal CH2: " & ReceivedRawRefChSignal
 
-                        ReceivedRawMeasChSignalHighByte = buffer(8)
-                        ReceivedRawMeasChSignalLowByte = buffer(9)
-                        ReceivedRawMeasChSignal = (&H100 * ReceivedRawMeasChSignalLowByte) Or
-                        ReceivedRawMeasChSignalHighByte
+                        ReceivedRawMeasChSignalLowByte = buffer(8)
+                        ReceivedRawMeasChSignalHighByte = buffer(9)
+                        ReceivedRawMeasChSignal = (&H100 * ReceivedRawMeasChSignalHighByte) Or
+                        ReceivedRawMeasChSignalLowByte
 
 
                         LBLsignalCh1.Text = "Signal Ch1: " & ReceivedRawMeasChSignal
                         LBLch1Signal.Text = "Signal Ch1: " & ReceivedRawMeasChSignal
 
-                        ReceivedLampVoltageHighByte = buffer(12)
-                        ReceivedLampVoltageLowByte = buffer(13)
-                        ReceivedLampVoltage = (&H100 * ReceivedLampVoltageLowByte) Or
-                        ReceivedLampVoltageHighByte
+                        ReceivedLampVoltageLowByte = buffer(12)
+                        ReceivedLampVoltageHighByte = buffer(13)
+                        ReceivedLampVoltage = (&H100 * ReceivedLampVoltageHighByte) Or
+                        ReceivedLampVoltageLowByte
 
                         LBLlampVoltage1.Text = "Lamp output: " & ReceivedLampVoltage / 100
 
@@ -256,35 +256,35 @@ Partial Public Class Form1
                     If buffer(1) = "35" Then
                         'system set ******************************************************************
 
-                        RefChannelZeroSignalHighByte = buffer(3)
-                        RefChannelZeroSignalLowByte = buffer(2)
+                        RefChannelZeroSignalLowByte = buffer(3)
+                        RefChannelZeroSignalHighByte = buffer(2)
                         ' In this frame the byte at the lower index is multiplied by 256, the
                         ' opposite of the same fields in the 94 frame. Bytes 2 and 3 of 01 F4 hex
                         ' give 500.
-                        RefChannelZeroSignal = (&H100 * RefChannelZeroSignalLowByte) Or RefChannelZeroSignalHighByte
+                        RefChannelZeroSignal = (&H100 * RefChannelZeroSignalHighByte) Or RefChannelZeroSignalLowByte
                         LBLrefSignalRefsCh.Text = "Ref. Signal Reference Ch.: " & RefChannelZeroSignal
 
-                        MeasChannelZeroSignalHighByte = buffer(5)
-                        MeasChannelZeroSignalLowByte = buffer(4)
-                        MeasChannelZeroSignal = (&H100 * MeasChannelZeroSignalLowByte) Or MeasChannelZeroSignalHighByte
+                        MeasChannelZeroSignalLowByte = buffer(5)
+                        MeasChannelZeroSignalHighByte = buffer(4)
+                        MeasChannelZeroSignal = (&H100 * MeasChannelZeroSignalHighByte) Or MeasChannelZeroSignalLowByte
                         LBLrefSignalMeasCh.Text = "Ref. Signal Measuring Ch.: " & MeasChannelZeroSignal
 
 
-                        RefChDarkCurrentHighByte = buffer(7)
-                        RefChDarkCurrentLowByte = buffer(6)
-                        RefChDarkCurrent = (&H100 * RefChDarkCurrentLowByte) Or RefChDarkCurrentHighByte
+                        RefChDarkCurrentLowByte = buffer(7)
+                        RefChDarkCurrentHighByte = buffer(6)
+                        RefChDarkCurrent = (&H100 * RefChDarkCurrentHighByte) Or RefChDarkCurrentLowByte
                         LBLdarkCurrentCh2.Text = "Dark Current Ref. Ch.: " & RefChDarkCurrent
 
 
-                        MeasChDarkCurrentHighByte = buffer(9)
-                        MeasChDarkCurrentLowByte = buffer(8)
-                        MeasChDarkCurrent = (&H100 * MeasChDarkCurrentLowByte) Or MeasChDarkCurrentHighByte
+                        MeasChDarkCurrentLowByte = buffer(9)
+                        MeasChDarkCurrentHighByte = buffer(8)
+                        MeasChDarkCurrent = (&H100 * MeasChDarkCurrentHighByte) Or MeasChDarkCurrentLowByte
                         LBLdarkCurrentCh1.Text = "Dark Current Meas. Ch.: " & MeasChDarkCurrent
 
 
-                        MaxRangeInAUhighByte = buffer(11)
-                        MaxRangeInAUlowByte = buffer(10)
-                        MaxRangeInAU = (&H100 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte
+                        MaxRangeInAUlowByte = buffer(11)
+                        MaxRangeInAUhighByte = buffer(10)
+                        MaxRangeInAU = (&H100 * MaxRangeInAUhighByte) Or MaxRangeInAUlowByte
                         MaxRangeInAU = MaxRangeInAU / 1000
 
                         LBLmaxRangeAU.Text = MaxRangeInAU
@@ -332,25 +332,25 @@ Partial Public Class Form1
                     LBLDamp3.Text = Damping
 
                     'offset*******************************************************************************
-                    OffsetHighByte = buffer(9)
-                    OffsetLowByte = buffer(10)
-                    Offset = (&H100 * OffsetLowByte) Or OffsetHighByte
+                    OffsetLowByte = buffer(9)
+                    OffsetHighByte = buffer(10)
+                    Offset = (&H100 * OffsetHighByte) Or OffsetLowByte
                     ' Offset is sent in hundredths with a bias of 50: raw 5250 gives 2.5, raw 5000
                     ' gives 0 and raw 0 gives -50.
                     Offset = (Offset / 100) - 50.0
                     NUDoffset.Value = Offset
 
                     'gain*********************************************************************************
-                    GainHighByte = buffer(11)
-                    GainLowByte = buffer(12)
-                    Gain = (&H100 * GainLowByte) Or GainHighByte
+                    GainLowByte = buffer(11)
+                    GainHighByte = buffer(12)
+                    Gain = (&H100 * GainHighByte) Or GainLowByte
                     Gain = Gain / 1000
                     NUDgain.Value = Gain
 
                     'setpoint*****************************************************************************
-                    SetpointHighByte = buffer(13)
-                    SetpointLowByte = buffer(14)
-                    Setpoint = (&H100 * SetpointLowByte) Or SetpointHighByte
+                    SetpointLowByte = buffer(13)
+                    SetpointHighByte = buffer(14)
+                    Setpoint = (&H100 * SetpointHighByte) Or SetpointLowByte
                     ' Setpoint is in tenths, so raw 1234 gives 123.4. Below, hysteresis is in
                     ' hundredths, maximum range in tenths, the four samples in thousandths and the
                     ' four concentrations in tenths.
@@ -360,17 +360,17 @@ Partial Public Class Form1
 
 
                     'hysterese****************************************************************************
-                    HystereseHighByte = buffer(15)
-                    HystereseLowByte = buffer(16)
-                    Hysterese = (&H100 * HystereseLowByte) Or HystereseHighByte
+                    HystereseLowByte = buffer(15)
+                    HystereseHighByte = buffer(16)
+                    Hysterese = (&H100 * HystereseHighByte) Or HystereseLowByte
                     Hysterese = Hysterese / 100
                     LBLHyst3.Text = Hysterese
                     NUDhysterese.Value = Hysterese
 
                     'maximum range********************************************************************************
-                    MaximumRangeHighByte = buffer(17)
-                    MaximumRangeLowByte = buffer(18)
-                    MaximumRange = (&H100 * MaximumRangeLowByte) Or MaximumRangeHighByte
+                    MaximumRangeLowByte = buffer(17)
+                    MaximumRangeHighByte = buffer(18)
+                    MaximumRange = (&H100 * MaximumRangeHighByte) Or MaximumRangeLowByte
                     MaximumRange = MaximumRange / 10
                     ' When the value differs, this raises NUDsetMaxRange_ValueChanged, which
                     ' clamps the range control and writes command 6 back to the device. It runs
@@ -379,58 +379,58 @@ Partial Public Class Form1
                     NUDsetMaxRange.Value = MaximumRange
 
                     'resample 1**************************************************************************************
-                    Sample1HighByte = buffer(19)
-                    Sample1LowByte = buffer(20)
-                    Sample1 = (&H100 * Sample1LowByte) Or Sample1HighByte
+                    Sample1LowByte = buffer(19)
+                    Sample1HighByte = buffer(20)
+                    Sample1 = (&H100 * Sample1HighByte) Or Sample1LowByte
                     Sample1 = Sample1 / 1000
                     NUDsample1.Value = Sample1
 
                     'resample2****************************************************************************************
-                    Sample2HighByte = buffer(21)
-                    Sample2LowByte = buffer(22)
-                    Sample2 = (&H100 * Sample2LowByte) Or Sample2HighByte
+                    Sample2LowByte = buffer(21)
+                    Sample2HighByte = buffer(22)
+                    Sample2 = (&H100 * Sample2HighByte) Or Sample2LowByte
                     Sample2 = Sample2 / 1000
                     NUDsample2.Value = Sample2
 
                     'resample 3***************************************************************************************
-                    Sample3HighByte = buffer(23)
-                    Sample3LowByte = buffer(24)
-                    Sample3 = (&H100 * Sample3LowByte) Or Sample3HighByte
+                    Sample3LowByte = buffer(23)
+                    Sample3HighByte = buffer(24)
+                    Sample3 = (&H100 * Sample3HighByte) Or Sample3LowByte
                     Sample3 = Sample3 / 1000
                     NUDsample3.Value = Sample3
 
                     'resample 4 ************************************************************************************
-                    Sample4HighByte = buffer(25)
-                    Sample4LowByte = buffer(26)
-                    Sample4 = (&H100 * Sample4LowByte) Or Sample4HighByte
+                    Sample4LowByte = buffer(25)
+                    Sample4HighByte = buffer(26)
+                    Sample4 = (&H100 * Sample4HighByte) Or Sample4LowByte
                     Sample4 = Sample4 / 1000
                     NUDsample4.Value = Sample4
 
                     'CONC 1*****************************************************************************************
-                    Concentration1HighByte = buffer(27)
-                    Concentration1LowByte = buffer(28)
-                    Concentration1 = (&H100 * Concentration1LowByte) Or Concentration1HighByte
+                    Concentration1LowByte = buffer(27)
+                    Concentration1HighByte = buffer(28)
+                    Concentration1 = (&H100 * Concentration1HighByte) Or Concentration1LowByte
                     Concentration1 = Concentration1 / 10
                     NUD_Conc1.Value = Concentration1
 
                     'CONC 2***********************************************************************************
-                    Concentration2HighByte = buffer(29)
-                    Concentration2LowByte = buffer(30)
-                    Concentration2 = (&H100 * Concentration2LowByte) Or Concentration2HighByte
+                    Concentration2LowByte = buffer(29)
+                    Concentration2HighByte = buffer(30)
+                    Concentration2 = (&H100 * Concentration2HighByte) Or Concentration2LowByte
                     Concentration2 = Concentration2 / 10
                     NUD_Conc2.Value = Concentration2
 
                     'CONC 3**********************************************************************************
-                    Concentration3HighByte = buffer(31)
-                    Concentration3LowByte = buffer(32)
-                    Concentration3 = (&H100 * Concentration3LowByte) Or Concentration3HighByte
+                    Concentration3LowByte = buffer(31)
+                    Concentration3HighByte = buffer(32)
+                    Concentration3 = (&H100 * Concentration3HighByte) Or Concentration3LowByte
                     Concentration3 = Concentration3 / 10
                     NUD_Conc3.Value = Concentration3
 
                     'CONC 4**********************************************************************************
-                    Concentration4HighByte = buffer(33)
-                    Concentration4LowByte = buffer(34)
-                    Concentration4 = (&H100 * Concentration4LowByte) Or Concentration4HighByte
+                    Concentration4LowByte = buffer(33)
+                    Concentration4HighByte = buffer(34)
+                    Concentration4 = (&H100 * Concentration4HighByte) Or Concentration4LowByte
                     Concentration4 = Concentration4 / 10
                     NUD_Conc4.Value = Concentration4
 
@@ -467,9 +467,9 @@ Partial Public Class Form1
                     NUDadjustRefChSignal.Value = GainRefChSignal
 
                     'gain Lampenversorgung*******************************************************************
-                    GainLampVoltageHighByte = buffer(39)
-                    GainLampVoltageLowByte = buffer(40)
-                    GainLampVoltage = (&H100 * GainLampVoltageLowByte) Or GainLampVoltageHighByte
+                    GainLampVoltageLowByte = buffer(39)
+                    GainLampVoltageHighByte = buffer(40)
+                    GainLampVoltage = (&H100 * GainLampVoltageHighByte) Or GainLampVoltageLowByte
                     NUDlampVoltage.Value = GainLampVoltage
 
                     'Analog Output Zero***********************************************************************
@@ -479,9 +479,9 @@ Partial Public Class Form1
                     NUD_AOzero.Value = AOzero - 127
 
                     'Analog Output Span************************************************************************
-                    AOspanHighByte = buffer(42)
-                    AOspanLowByte = buffer(43)
-                    AOspan = (&H100 * AOspanLowByte) Or AOspanHighByte
+                    AOspanLowByte = buffer(42)
+                    AOspanHighByte = buffer(43)
+                    AOspan = (&H100 * AOspanHighByte) Or AOspanLowByte
                     ' Span is in thousandths, so raw 1000 gives 1.
                     NUD_AOspan.Value = AOspan / 1000
 
@@ -499,40 +499,40 @@ Partial Public Class Form1
                     If AOonError = 20 Then RDB_AOonError20mA.Checked = True
                     If AOonError = 2 Then RDB_AOonError2mA.Checked = True
                     ''RefChannelZeroSignal******************************************************************** 
-                    RefChannelZeroSignalHighByte = buffer(46)
-                    RefChannelZeroSignalLowByte = buffer(47)
-                    RefChannelZeroSignal = (&H100 * RefChannelZeroSignalLowByte) Or RefChannelZeroSignalHighByte
+                    RefChannelZeroSignalLowByte = buffer(46)
+                    RefChannelZeroSignalHighByte = buffer(47)
+                    RefChannelZeroSignal = (&H100 * RefChannelZeroSignalHighByte) Or RefChannelZeroSignalLowByte
                     LBLrefSignalRefsCh.Text = "Ref. Signal Reference Ch.: " & RefChannelZeroSignal
 
                     'MeasChannelZeroSignal*******************************************************************
-                    MeasChannelZeroSignalHighByte = buffer(48)
-                    MeasChannelZeroSignalLowByte = buffer(49)
-                    MeasChannelZeroSignal = (&H100 * MeasChannelZeroSignalLowByte) Or MeasChannelZeroSignalHighByte
+                    MeasChannelZeroSignalLowByte = buffer(48)
+                    MeasChannelZeroSignalHighByte = buffer(49)
+                    MeasChannelZeroSignal = (&H100 * MeasChannelZeroSignalHighByte) Or MeasChannelZeroSignalLowByte
                     LBLrefSignalMeasCh.Text = "Ref. Signal Measuring Ch.: " & MeasChannelZeroSignal
 
 
-                    RefChDarkCurrentHighByte = buffer(50)
-                    RefChDarkCurrentLowByte = buffer(51)
-                    RefChDarkCurrent = (&H100 * RefChDarkCurrentLowByte) Or RefChDarkCurrentHighByte
+                    RefChDarkCurrentLowByte = buffer(50)
+                    RefChDarkCurrentHighByte = buffer(51)
+                    RefChDarkCurrent = (&H100 * RefChDarkCurrentHighByte) Or RefChDarkCurrentLowByte
                     LBLdarkCurrentCh2.Text = "Dark Current Ref. Ch.: " & RefChDarkCurrent
 
 
-                    MeasChDarkCurrentHighByte = buffer(52)
-                    MeasChDarkCurrentLowByte = buffer(53)
-                    MeasChDarkCurrent = (&H100 * MeasChDarkCurrentLowByte) Or MeasChDarkCurrentHighByte
+                    MeasChDarkCurrentLowByte = buffer(52)
+                    MeasChDarkCurrentHighByte = buffer(53)
+                    MeasChDarkCurrent = (&H100 * MeasChDarkCurrentHighByte) Or MeasChDarkCurrentLowByte
                     LBLdarkCurrentCh1.Text = "Dark Current Meas. Ch.: " & MeasChDarkCurrent
 
 
-                    MaxRangeInAUhighByte = buffer(54)
-                    MaxRangeInAUlowByte = buffer(55)
-                    MaxRangeInAU = (&H100 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte
+                    MaxRangeInAUlowByte = buffer(54)
+                    MaxRangeInAUhighByte = buffer(55)
+                    MaxRangeInAU = (&H100 * MaxRangeInAUhighByte) Or MaxRangeInAUlowByte
                     MaxRangeInAU = MaxRangeInAU / 1000
 
                     ' Range comes from bytes 2 and 3, in tenths, and is loaded after the maximum
                     ' range on purpose.
-                    RangeHighByte = buffer(2)
-                    RangeLowByte = buffer(3)
-                    Range = (&H100 * RangeLowByte) Or RangeHighByte
+                    RangeLowByte = buffer(2)
+                    RangeHighByte = buffer(3)
+                    Range = (&H100 * RangeHighByte) Or RangeLowByte
                     Range = Range / 10
                     LBLRange3.Text = "0 - " & Range
                     NUDsetRange.Value = Range
@@ -543,19 +543,19 @@ Partial Public Class Form1
                     If MarkerSystemFailORcleaning = 1 Then RDBcleaning.Checked = True
                     If MarkerSystemFailORcleaning = 0 Then RDBSysFail.Checked = True
                     ' Cleaning interval, duration and delay are raw 16-bit counts with no scaling.
-                    CleaningIntervalHighByte = buffer(57)
-                    CleaningIntervalLowByte = buffer(58)
-                    CleaningInterval = (&H100 * CleaningIntervalLowByte) Or CleaningIntervalHighByte
+                    CleaningIntervalLowByte = buffer(57)
+                    CleaningIntervalHighByte = buffer(58)
+                    CleaningInterval = (&H100 * CleaningIntervalHighByte) Or CleaningIntervalLowByte
                     NUDcleaningIntervall.Value = CleaningInterval
 
-                    CleaningDurationHighByte = buffer(59)
-                    CleaningDurationLowByte = buffer(60)
-                    CleaningDuration = (&H100 * CleaningDurationLowByte) Or CleaningDurationHighByte
+                    CleaningDurationLowByte = buffer(59)
+                    CleaningDurationHighByte = buffer(60)
+                    CleaningDuration = (&H100 * CleaningDurationHighByte) Or CleaningDurationLowByte
                     NUDcleaningDuration.Value = CleaningDuration
 
-                    CleaningDelayHighByte = buffer(61)
-                    CleaningDelayLowByte = buffer(62)
-                    CleaningDelay = (&H100 * CleaningDelayLowByte) Or CleaningDelayHighByte
+                    CleaningDelayLowByte = buffer(61)
+                    CleaningDelayHighByte = buffer(62)
+                    CleaningDelay = (&H100 * CleaningDelayHighByte) Or CleaningDelayLowByte
                     NUDcleaningDelay.Value = CleaningDelay
 
                     buffer(1) = 0

@@ -17,24 +17,24 @@ Partial Public Class Form1
     ''' A high and low byte pair can carry a whole number from 0 to 65535 only. Decimal fields with
     ''' fractions or negative values cannot pass through such a pair unchanged.
     ''' </summary>
-    Dim SetpointHighByte As Byte
     Dim SetpointLowByte As Byte
+    Dim SetpointHighByte As Byte
     Dim Hysterese As Decimal
-    Dim LowByteOffset As Byte
     Dim HighByteOffset As Byte
-    Dim LowByteHysterese As Byte
+    Dim LowByteOffset As Byte
     Dim HighByteHysterese As Byte
+    Dim LowByteHysterese As Byte
     Dim ReceivedMeasuringValue As Decimal
     Dim ReceivedMeasuringValueII As Double
     Dim ReceivedRawMeasuringValue As Decimal
-    Dim ReceivedRawMeasuringValueHighByte As Byte
     Dim ReceivedRawMeasuringValueLowByte As Byte
+    Dim ReceivedRawMeasuringValueHighByte As Byte
     Dim ReceivedRawMeasChSignal As Decimal
-    Dim ReceivedRawMeasChSignalHighByte As Byte
     Dim ReceivedRawMeasChSignalLowByte As Byte
+    Dim ReceivedRawMeasChSignalHighByte As Byte
     Dim ReceivedRawRefChSignal As Decimal
-    Dim ReceivedRawRefChSignalHighByte As Byte
     Dim ReceivedRawRefChSignalLowByte As Byte
+    Dim ReceivedRawRefChSignalHighByte As Byte
     Dim AOselector As Byte
     Dim AOcalPointer As Byte
     ''' <summary>
@@ -47,11 +47,11 @@ Partial Public Class Form1
     Dim MeasuringMode As Byte
     Dim GainLampVoltage As Integer
     Dim ReceivedLampVoltage As Decimal
-    Dim ReceivedLampVoltageHighByte As Byte
     Dim ReceivedLampVoltageLowByte As Byte
+    Dim ReceivedLampVoltageHighByte As Byte
     Dim ReceivedUnit As Integer
-    Dim ReceivedUnitHighByte As Byte
     Dim ReceivedUnitLowByte As Byte
+    Dim ReceivedUnitHighByte As Byte
     Dim Sample1 As Decimal
     Dim Sample2 As Decimal
     Dim Sample3 As Decimal
@@ -90,46 +90,46 @@ Partial Public Class Form1
     Dim RDB8 As Byte
     Dim CHBX1 As Byte
     Dim CHBX2 As Byte
-    Dim MaxRangeInAUhighByte As Byte
     Dim MaxRangeInAUlowByte As Byte
-    Dim MeasChDarkCurrentHighByte As Byte
+    Dim MaxRangeInAUhighByte As Byte
     Dim MeasChDarkCurrentLowByte As Byte
-    Dim RefChDarkCurrentHighByte As Byte
+    Dim MeasChDarkCurrentHighByte As Byte
     Dim RefChDarkCurrentLowByte As Byte
-    Dim MeasChannelZeroSignalLowByte As Byte
+    Dim RefChDarkCurrentHighByte As Byte
     Dim MeasChannelZeroSignalHighByte As Byte
-    Dim RefChannelZeroSignalLowByte As Byte
+    Dim MeasChannelZeroSignalLowByte As Byte
     Dim RefChannelZeroSignalHighByte As Byte
-    Dim RangeHighByte As Byte
+    Dim RefChannelZeroSignalLowByte As Byte
     Dim RangeLowByte As Byte
-    Dim OffsetHighByte As Byte
+    Dim RangeHighByte As Byte
     Dim OffsetLowByte As Byte
-    Dim GainHighByte As Byte
+    Dim OffsetHighByte As Byte
     Dim GainLowByte As Byte
-    Dim HystereseHighByte As Byte
+    Dim GainHighByte As Byte
     Dim HystereseLowByte As Byte
-    Dim MaximumRangeHighByte As Byte
+    Dim HystereseHighByte As Byte
     Dim MaximumRangeLowByte As Byte
-    Dim Sample1HighByte As Byte
+    Dim MaximumRangeHighByte As Byte
     Dim Sample1LowByte As Byte
-    Dim Sample2HighByte As Byte
+    Dim Sample1HighByte As Byte
     Dim Sample2LowByte As Byte
-    Dim Sample3HighByte As Byte
+    Dim Sample2HighByte As Byte
     Dim Sample3LowByte As Byte
-    Dim Sample4HighByte As Byte
+    Dim Sample3HighByte As Byte
     Dim Sample4LowByte As Byte
-    Dim Concentration1HighByte As Byte
+    Dim Sample4HighByte As Byte
     Dim Concentration1LowByte As Byte
-    Dim Concentration2HighByte As Byte
+    Dim Concentration1HighByte As Byte
     Dim Concentration2LowByte As Byte
-    Dim Concentration3HighByte As Byte
+    Dim Concentration2HighByte As Byte
     Dim Concentration3LowByte As Byte
-    Dim Concentration4HighByte As Byte
+    Dim Concentration3HighByte As Byte
     Dim Concentration4LowByte As Byte
-    Dim GainLampVoltageHighByte As Byte
+    Dim Concentration4HighByte As Byte
     Dim GainLampVoltageLowByte As Byte
-    Dim AOspanHighByte As Byte
+    Dim GainLampVoltageHighByte As Byte
     Dim AOspanLowByte As Byte
+    Dim AOspanHighByte As Byte
     Dim ExitText As String
     Dim LBL_ReceiveDataText As String
     Dim LBL_SystemSetHideText As String
@@ -192,14 +192,14 @@ Partial Public Class Form1
     ''' above 65535 cannot be carried by the two bytes without loss.
     ''' </summary>
     Dim CleaningInterval As Integer
-    Dim CleaningIntervalHighByte As Byte
     Dim CleaningIntervalLowByte As Byte
+    Dim CleaningIntervalHighByte As Byte
     Dim CleaningDuration As Integer
-    Dim CleaningDurationHighByte As Byte
     Dim CleaningDurationLowByte As Byte
+    Dim CleaningDurationHighByte As Byte
     Dim CleaningDelay As Integer
-    Dim CleaningDelayHighByte As Byte
     Dim CleaningDelayLowByte As Byte
+    Dim CleaningDelayHighByte As Byte
     Dim RDBcleaningText As String
     Dim RDBSysFailText As String
     Dim NUDcleaningIntervallText As String
